@@ -1,0 +1,3 @@
+Public Class StatusClass
+
+End Class
